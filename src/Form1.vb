@@ -20,6 +20,7 @@ Public Class Form1
         ' previous entry's notes.
         TextBox1.Clear()
         TextBox2.Clear()
+        PictureBox2.Image = Nothing
 
 
         ' Select Case compares the item's text with each string exactly, including case and
@@ -91,8 +92,6 @@ Public Class Form1
                 PictureBox1.Image = Image.FromFile("C:\Users\LabUser\source\repos\Medical Research\My Project\ontwakening2.png")
 
 
-                ' PictureBox2 is assigned only here and is never cleared. It goes on showing this
-                ' picture after another entry is selected.
                 PictureBox2.Image = Image.FromFile("C:\Users\LabUser\source\repos\Medical Research\My Project\ph0.jpg")
 
 
@@ -132,23 +131,21 @@ Public Class Form1
                 Dim sw As StreamWriter
                 ' False overwrites the file instead of appending to it.
                 sw = New StreamWriter("C:\Users\LabUser\source\repos\Medical Research\My Project\Backformed Electron.txt", False)
-                ' WriteLine adds a line break after the text, and ReadAllText keeps it on load.
-                ' Each load and save cycle therefore adds one more trailing line break.
-                sw.WriteLine(TextBox2.Text)
+                sw.Write(TextBox2.Text)
                 sw.Close()
 
             Case "KL+"
 
                 Dim sw As StreamWriter
                 sw = New StreamWriter("C:\Users\LabUser\source\repos\Medical Research\My Project\KL.txt", False)
-                sw.WriteLine(TextBox2.Text)
+                sw.Write(TextBox2.Text)
                 sw.Close()
 
             Case "Anti-gesteldde Proton"
 
                 Dim sw As StreamWriter
                 sw = New StreamWriter("C:\Users\LabUser\source\repos\Medical Research\My Project\an.txt", False)
-                sw.WriteLine(TextBox2.Text)
+                sw.Write(TextBox2.Text)
                 sw.Close()
 
 
@@ -156,42 +153,42 @@ Public Class Form1
 
                 Dim sw As StreamWriter
                 sw = New StreamWriter("C:\Users\LabUser\source\repos\Medical Research\My Project\en.txt", False)
-                sw.WriteLine(TextBox2.Text)
+                sw.Write(TextBox2.Text)
                 sw.Close()
 
             Case "Backformed Electric magnetic"
 
                 Dim sw As StreamWriter
                 sw = New StreamWriter("C:\Users\LabUser\source\repos\Medical Research\My Project\bem.txt", False)
-                sw.WriteLine(TextBox2.Text)
+                sw.Write(TextBox2.Text)
                 sw.Close()
 
             Case "Vacuum Electric"
 
                 Dim sw As StreamWriter
                 sw = New StreamWriter("C:\Users\LabUser\source\repos\Medical Research\My Project\ev.txt", False)
-                sw.WriteLine(TextBox2.Text)
+                sw.Write(TextBox2.Text)
                 sw.Close()
 
             Case "Infrarood"
 
                 Dim sw As StreamWriter
                 sw = New StreamWriter("C:\Users\LabUser\source\repos\Medical Research\My Project\i.txt", False)
-                sw.WriteLine(TextBox2.Text)
+                sw.Write(TextBox2.Text)
                 sw.Close()
 
             Case "Electric"
 
                 Dim sw As StreamWriter
                 sw = New StreamWriter("C:\Users\LabUser\source\repos\Medical Research\My Project\ec.txt", False)
-                sw.WriteLine(TextBox2.Text)
+                sw.Write(TextBox2.Text)
                 sw.Close()
 
             Case "Electro Magnetic"
 
                 Dim sw As StreamWriter
                 sw = New StreamWriter("C:\Users\LabUser\source\repos\Medical Research\My Project\emn.txt", False)
-                sw.WriteLine(TextBox2.Text)
+                sw.Write(TextBox2.Text)
                 sw.Close()
 
         End Select
@@ -212,21 +209,21 @@ Public Class Form1
 
                 Dim sw As StreamWriter
                 sw = New StreamWriter("C:\Users\LabUser\source\repos\Medical Research\My Project\Backformed Electron 2.txt", False)
-                sw.WriteLine(TextBox1.Text)
+                sw.Write(TextBox1.Text)
                 sw.Close()
 
             Case "KL+"
 
                 Dim sw As StreamWriter
                 sw = New StreamWriter("C:\Users\LabUser\source\repos\Medical Research\My Project\KL2.txt", False)
-                sw.WriteLine(TextBox1.Text)
+                sw.Write(TextBox1.Text)
                 sw.Close()
 
             Case "Anti-gesteldde Proton"
 
                 Dim sw As StreamWriter
                 sw = New StreamWriter("C:\Users\LabUser\source\repos\Medical Research\My Project\an2.txt", False)
-                sw.WriteLine(TextBox1.Text)
+                sw.Write(TextBox1.Text)
                 sw.Close()
 
 
@@ -234,21 +231,21 @@ Public Class Form1
 
                 Dim sw As StreamWriter
                 sw = New StreamWriter("C:\Users\LabUser\source\repos\Medical Research\My Project\en2.txt", False)
-                sw.WriteLine(TextBox1.Text)
+                sw.Write(TextBox1.Text)
                 sw.Close()
 
             Case "Backformed Electric magnetic"
 
                 Dim sw As StreamWriter
                 sw = New StreamWriter("C:\Users\LabUser\source\repos\Medical Research\My Project\bem2.txt", False)
-                sw.WriteLine(TextBox1.Text)
+                sw.Write(TextBox1.Text)
                 sw.Close()
 
             Case "Vacuum Electric"
 
                 Dim sw As StreamWriter
                 sw = New StreamWriter("C:\Users\LabUser\source\repos\Medical Research\My Project\ev2.txt", False)
-                sw.WriteLine(TextBox1.Text)
+                sw.Write(TextBox1.Text)
                 sw.Close()
 
 
@@ -256,21 +253,21 @@ Public Class Form1
 
                 Dim sw As StreamWriter
                 sw = New StreamWriter("C:\Users\LabUser\source\repos\Medical Research\My Project\i2.txt", False)
-                sw.WriteLine(TextBox1.Text)
+                sw.Write(TextBox1.Text)
                 sw.Close()
 
             Case "Electric"
 
                 Dim sw As StreamWriter
                 sw = New StreamWriter("C:\Users\LabUser\source\repos\Medical Research\My Project\ec2.txt", False)
-                sw.WriteLine(TextBox1.Text)
+                sw.Write(TextBox1.Text)
                 sw.Close()
 
             Case "Electro Magnetic"
 
                 Dim sw As StreamWriter
                 sw = New StreamWriter("C:\Users\LabUser\source\repos\Medical Research\My Project\emn2.txt", False)
-                sw.WriteLine(TextBox1.Text)
+                sw.Write(TextBox1.Text)
                 sw.Close()
 
         End Select

@@ -32,7 +32,7 @@ Public Class Form1Tests
     End Sub
 
     Private Function Snapshot() As String()
-        Return Directory.GetFiles(Folder).Select(Function(f) f & ":" & File.ReadAllText(f)).ToArray()
+        Return Directory.GetFiles(Folder).Select(Function(f) f & ":" & BitConverter.ToString(File.ReadAllBytes(f))).ToArray()
     End Function
 
     <Fact>
@@ -97,5 +97,21 @@ Public Class Form1Tests
         Form.Button1.PerformClick()
         Form.Button2.PerformClick()
         Assert.Equal(Before, Snapshot())
+    End Sub
+
+    <Fact>
+    Public Sub SaveWithoutAnEditKeepsBothNotes()
+        Form.ListBox1.SelectedItem = "KL+"
+        Dim Before = Snapshot()
+        Form.Button1.PerformClick()
+        Form.Button2.PerformClick()
+        Assert.Equal(Before, Snapshot())
+    End Sub
+
+    <Fact>
+    Public Sub NextEntryClearsInfraroodsSecondPicture()
+        Form.ListBox1.SelectedItem = "Infrarood"
+        Form.ListBox1.SelectedItem = "KL+"
+        Assert.Null(Form.PictureBox2.Image)
     End Sub
 End Class
