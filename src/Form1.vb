@@ -20,12 +20,17 @@ Public Class Form1
         ' previous entry's notes.
         TextBox1.Clear()
         TextBox2.Clear()
+        PictureBox1.Image?.Dispose()
+        PictureBox2.Image?.Dispose()
+        PictureBox1.Image = Nothing
         PictureBox2.Image = Nothing
 
 
         ' Select Case compares the item's text with each string exactly, including case and
         ' spacing.
         Dim Selection As Object = ListBox1.SelectedItem
+        ' A note or picture that does not exist yet is skipped, so its box stays empty.
+        On Error Resume Next
         Select Case Selection
             Case "Backformed Electron"
 
@@ -112,6 +117,7 @@ Public Class Form1
                 PictureBox1.Image = Image.FromFile("C:\Users\LabUser\source\repos\Medical Research\My Project\ssa.png")
 
         End Select
+        On Error GoTo 0
         ' WaitToComplete blocks the UI thread until the sound ends. The form does not respond to
         ' input during that time.
         My.Computer.Audio.Play("C:\Users\LabUser\source\kaart\Kaart\My Project\bleep4.wav", Microsoft.VisualBasic.AudioPlayMode.WaitToComplete)

@@ -49,6 +49,17 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub SelectLeavesTheBoxOfAMissingFileEmpty()
+        Form.ListBox1.SelectedItem = "Infrarood"
+        File.Delete(Notes & "KL.txt")
+        File.Delete(Notes & "kl+.jpg")
+        Form.ListBox1.SelectedItem = "KL+"
+        Assert.Equal("", Form.TextBox2.Text)
+        Assert.Equal("kl log", Form.TextBox1.Text)
+        Assert.Null(Form.PictureBox1.Image)
+    End Sub
+
+    <Fact>
     Public Sub SaveUnderTheListWritesTheFrequencyNote()
         Form.ListBox1.SelectedItem = "KL+"
         Form.TextBox2.Text = "new frequency"
@@ -111,7 +122,9 @@ Public Class Form1Tests
     <Fact>
     Public Sub NextEntryClearsInfraroodsSecondPicture()
         Form.ListBox1.SelectedItem = "Infrarood"
+        Dim Shown = Form.PictureBox2.Image
         Form.ListBox1.SelectedItem = "KL+"
         Assert.Null(Form.PictureBox2.Image)
+        Assert.Throws(Of ArgumentException)(Function() Shown.Width)
     End Sub
 End Class
