@@ -26,12 +26,11 @@ Public Class Form1
         PictureBox2.Image = Nothing
 
 
-        ' Select Case compares the item's text with each string exactly, including case and
-        ' spacing.
-        Dim Selection As Object = ListBox1.SelectedItem
         ' A note or picture that does not exist yet is skipped, so its box stays empty.
         On Error Resume Next
-        Select Case Selection
+        ' Select Case compares the item's text with each string exactly, including case and
+        ' spacing.
+        Select Case ListBox1.SelectedItem
             Case "Backformed Electron"
 
                 ' TextBox2, under the "Frequency" label, always gets the file without the "2".
@@ -129,8 +128,7 @@ Public Class Form1
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 
-        Dim Selection As Object = ListBox1.SelectedItem
-        Select Case Selection
+        Select Case ListBox1.SelectedItem
             Case "Backformed Electron"
 
 
@@ -209,8 +207,7 @@ Public Class Form1
     ''' </summary>
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
 
-        Dim Selection As Object = ListBox1.SelectedItem
-        Select Case Selection
+        Select Case ListBox1.SelectedItem
             Case "Backformed Electron"
 
                 Dim sw As StreamWriter
